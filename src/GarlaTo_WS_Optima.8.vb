@@ -1,0 +1,4 @@
+Partial Public Class GarlaTo_WS_Optima
+    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+
+End Class
