@@ -17,7 +17,7 @@ Partial Public Class GarlaTo_WS_Optima
     ''' the method still compiles. The first string goes in the SOAPAction header and must match
     ''' the service's operation.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_zepnij_dokumenty", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_zepnij_dokumenty", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_zepnij_dokumenty(ByVal _Lewe_ID_Dokumentu As String, ByVal _TypDokumentu_Lewego As String, ByVal _Prawe_ID_Dokumentu As String, ByVal _TypDokumentu_Prawego As String, ByVal _KEY As String) As String
         ' The array is matched by position to this method's parameters, so its order must stay
         ' the same as the signature. The name string selects the attributed method above. A
@@ -62,7 +62,7 @@ Partial Public Class GarlaTo_WS_Optima
         End If
     End Sub
     
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_operator_dodaj", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_operator_dodaj", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_operator_dodaj(ByVal _Kod_Operatora As String, ByVal _Nazwisko_Operatora As String, ByVal _KEY As String) As String
         Dim results() As Object = Me.Invoke("JK_operator_dodaj", New Object() {_Kod_Operatora, _Nazwisko_Operatora, _KEY})
         Return CType(results(0),String)
@@ -87,7 +87,7 @@ Partial Public Class GarlaTo_WS_Optima
         End If
     End Sub
     
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_operator_zablokuj", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_operator_zablokuj", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_operator_zablokuj(ByVal _Kod_Operatora As String, ByVal _KEY As String) As String
         Dim results() As Object = Me.Invoke("JK_operator_zablokuj", New Object() {_Kod_Operatora, _KEY})
         Return CType(results(0),String)
@@ -111,7 +111,7 @@ Partial Public Class GarlaTo_WS_Optima
         End If
     End Sub
     
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_operator_odblokuj", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_operator_odblokuj", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_operator_odblokuj(ByVal _Kod_Operatora As String, ByVal _KEY As String) As String
         Dim results() As Object = Me.Invoke("JK_operator_odblokuj", New Object() {_Kod_Operatora, _KEY})
         Return CType(results(0),String)
@@ -135,7 +135,7 @@ Partial Public Class GarlaTo_WS_Optima
         End If
     End Sub
     
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_dodaj_firme", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_dodaj_firme", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_dodaj_firme(ByVal _NazaBazy As String, ByVal _NazaBazyWzoru As String, ByVal _KEY As String) As String
         Dim results() As Object = Me.Invoke("JK_dodaj_firme", New Object() {_NazaBazy, _NazaBazyWzoru, _KEY})
         Return CType(results(0),String)
@@ -159,7 +159,7 @@ Partial Public Class GarlaTo_WS_Optima
         End If
     End Sub
     
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_wykonaj_kopie_firmy", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_wykonaj_kopie_firmy", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_wykonaj_kopie_firmy(ByVal _KEY As String) As String
         Dim results() As Object = Me.Invoke("JK_wykonaj_kopie_firmy", New Object() {_KEY})
         Return CType(results(0),String)
@@ -183,7 +183,7 @@ Partial Public Class GarlaTo_WS_Optima
         End If
     End Sub
     
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_przywroc_kopie_firmy", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_przywroc_kopie_firmy", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_przywroc_kopie_firmy(ByVal _NazaBazy As String, ByVal _KEY As String) As String
         Dim results() As Object = Me.Invoke("JK_przywroc_kopie_firmy", New Object() {_NazaBazy, _KEY})
         Return CType(results(0),String)
@@ -207,7 +207,7 @@ Partial Public Class GarlaTo_WS_Optima
         End If
     End Sub
     
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_edytuj_pieczatke_firmy", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_edytuj_pieczatke_firmy", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_edytuj_pieczatke_firmy(ByVal _JSON As String, ByVal _KEY As String) As String
         Dim results() As Object = Me.Invoke("JK_edytuj_pieczatke_firmy", New Object() {_JSON, _KEY})
         Return CType(results(0),String)
@@ -231,7 +231,7 @@ Partial Public Class GarlaTo_WS_Optima
         End If
     End Sub
     
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_dodaj_kategorie", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_dodaj_kategorie", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_dodaj_kategorie(ByVal _JSON As String, ByVal _KEY As String) As String
         Dim results() As Object = Me.Invoke("JK_dodaj_kategorie", New Object() {_JSON, _KEY})
         Return CType(results(0),String)
@@ -255,7 +255,7 @@ Partial Public Class GarlaTo_WS_Optima
         End If
     End Sub
     
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://optima-ws.example/wsdl/JK_edytuj_kategorie", RequestNamespace:="http://optima-ws.example/wsdl/", ResponseNamespace:="http://optima-ws.example/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://garlato.pl/wsdl/JK_edytuj_kategorie", RequestNamespace:="http://garlato.pl/wsdl/", ResponseNamespace:="http://garlato.pl/wsdl/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function JK_edytuj_kategorie(ByVal _JSON As String, ByVal _Kat_KatID As String, ByVal _KEY As String) As String
         Dim results() As Object = Me.Invoke("JK_edytuj_kategorie", New Object() {_JSON, _Kat_KatID, _KEY})
         Return CType(results(0),String)
