@@ -40,11 +40,15 @@ Module GarlaTo_WS_Optima_Stub
                                  Security.SecurityElement.Escape(New String(ex.Message.Where(AddressOf XmlConvert.IsXmlChar).ToArray())) & "</faultstring><detail /></soap:Fault>")
         End Try
         Dim _Bajty As Byte() = Text.Encoding.UTF8.GetBytes(_Odpowiedz)
-        _Ctx.Response.StatusCode = _Status
-        _Ctx.Response.ContentType = "text/xml; charset=utf-8"
-        _Ctx.Response.ContentLength64 = _Bajty.Length
-        _Ctx.Response.OutputStream.Write(_Bajty, 0, _Bajty.Length)
-        _Ctx.Response.Close()
+        Try
+            _Ctx.Response.StatusCode = _Status
+            _Ctx.Response.ContentType = "text/xml; charset=utf-8"
+            _Ctx.Response.ContentLength64 = _Bajty.Length
+            _Ctx.Response.OutputStream.Write(_Bajty, 0, _Bajty.Length)
+            _Ctx.Response.Close()
+        Catch ex As Exception
+            ' the client left (a cancelled call): nothing to answer
+        End Try
     End Sub
 
     ''' <summary>Reads the request envelope and builds the reply of its operation.</summary>
