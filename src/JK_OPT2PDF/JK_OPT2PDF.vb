@@ -574,7 +574,7 @@ Public Class JK_OPT2PDF
         Tabela_WykonajPolecenie("update dbo.JK_OPT2PDF set OPT2PDF_Archiwalny = 1 where OPT2PDF_Wydr_Typ = '" & IIf(param(10).Trim <> "", param(10).trim.ToUpper, _Domyslny_Rodzaj_Wydruku.Trim) & "' and OPT2PDF_Filtr = '" & param(1).ToString.Trim.Replace("'", "''") & "'", False, 0)
         Dim _ID_JK_OPT2PDF As Integer = Tabela_Insert("dbo.JK_OPT2PDF", "OPT2PDF_Wydr_Typ, OPT2PDF_Filtr, OPT2PDF_Wydr_Data, OPT2PDF_Wydr_Status, OPT2PDF_eMail_Data, OPT2PDF_eMail_eMail, OPT2PDF_eMail_Status", _VL, "OPT2PDF_ID", "OPT2PDF_ID", False, 0)
         If _Zalogowano = False Then
-            If JK_CDN_Logowanie_OPT("KB;HA", Nothing, New CDNBase.Application, JK_OPT_Login, False, Nothing, False) = True Then
+            If JK_CDN_Logowanie_OPT("KB;HA", New String() {_OPT_Operator, _OPT_Haslo, _OPT_Firma}, New CDNBase.Application, JK_OPT_Login, False, Nothing, False) = True Then
                 _Zalogowano = True
             Else
                 _Zalogowano = False
@@ -792,7 +792,7 @@ Public Class JK_OPT2PDF
         Return _Error
     End Function
 
-    Function Wydruk_OPT2PDF(ByVal _Oper As String, ByVal _Pass As String, ByVal _Baza As String, ByVal FiltrTPS As String, ByVal ZrodloID As Integer, ByVal ID As Integer, ByVal _Plik_Wynikowy_Sciezka As String, ByVal _Plik_Wynikowy_Nazwa As String, Optional ByVal _Rodzaj_Dokumentu As Rodzaj_Dokumentu = Rodzaj_Dokumentu.Handlowy, Optional ByVal Param As Object = Nothing) As Object
+    Function Wydruk_OPT2PDF(ByVal _Oper As String, ByVal _Pass As String, ByVal _Baza As String, ByVal FiltrTPS As String, ByVal ZrodloID As String, ByVal ID As String, ByVal _Plik_Wynikowy_Sciezka As String, ByVal _Plik_Wynikowy_Nazwa As String, Optional ByVal _Rodzaj_Dokumentu As Rodzaj_Dokumentu = Rodzaj_Dokumentu.Handlowy, Optional ByVal Param As Object = Nothing) As Object
         Wydruk_OPT2PDF = "Błąd"
         Try
             Pokaz_Balon("WYCZYSC")
@@ -800,7 +800,7 @@ Public Class JK_OPT2PDF
             Dim Sesja As CDNBase.AdoSession
 
             If _Zalogowano = False Then
-                If JK_CDN_Logowanie_OPT("KB;HA", Nothing, New CDNBase.Application, JK_OPT_Login, False, Nothing, False) = True Then
+                If JK_CDN_Logowanie_OPT("KB;HA", New String() {_Oper, _Pass, _Baza}, New CDNBase.Application, JK_OPT_Login, False, Nothing, False) = True Then
                     _Zalogowano = True
                 Else
                     Exit Function

@@ -73,7 +73,7 @@ Public Class GarlaTo_WS_OptimaTests
     <Fact>
     Public Sub Adres_z_ustawien_i_domyslne_poswiadczenia()
         Dim WS As New GarlaTo_WS_Optima
-        Assert.Equal(JK_OPT2PDF.pl.garlato.My.MySettings.Default.JK_OPT2PDF_pl_garlato_GarlaTo_WS_Optima, WS.Url)
+        Assert.Equal(Global.JK_OPT2PDF.pl.garlato.My.MySettings.Default.JK_OPT2PDF_pl_garlato_GarlaTo_WS_Optima, WS.Url)
         Assert.True(WS.UseDefaultCredentials)
         WS.Url = "http://ws.firma.example/GarlaTo_WS_Optima.asmx"
         Assert.False(WS.UseDefaultCredentials)
