@@ -4,6 +4,8 @@
 Friend Module Testy_Wspolne
 
     Private _Polaczono As Boolean
+    ''' <summary>The company database of this run; also its Optima company name.</summary>
+    Friend _Baza_Testowa As String = "JK_Testy_" & Guid.NewGuid.ToString("N").Substring(0, 8)
 
     ''' <summary>The repository's root: the stand-ins' folders (dane_poczta, dane_ftp) lie there.</summary>
     Friend Function Folder_Repozytorium() As String
@@ -23,7 +25,7 @@ Friend Module Testy_Wspolne
 
     Friend Sub Polacz()
         If _Polaczono Then Exit Sub
-        JK_Rejestry.Rejestr_Zapisz("Baza danych firmy", "JK_Testy_" & Guid.NewGuid.ToString("N").Substring(0, 8), False)
+        JK_Rejestry.Rejestr_Zapisz("Baza danych firmy", _Baza_Testowa, False)
         Dim F As New Windows.Forms.Form
         JK_Module1.Ustal_Connection(F, False, "KB;KP", True)
         Assert.True(F.Tag)
