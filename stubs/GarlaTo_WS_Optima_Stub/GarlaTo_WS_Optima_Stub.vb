@@ -1,12 +1,14 @@
 ' STAND-IN for the maker's GarlaTo_WS_Optima SOAP web service, which cannot be had here.
 ' A plain HttpListener on this machine that answers every document/literal wrapped operation:
-' the <op>Result is built from the parameter names and values it received
+' operations in http://garlato.pl/wsdl/; the <op>Result is built from the parameter names and values it received
 ' ("op(_Nazwa=wartosc;...)"), the void JSON operations get an envelope with no result, and a
 ' body it cannot read gets a soap:Fault (HTTP 500).
 ' Start: mono GarlaTo_WS_Optima_Stub.exe [prefix, default http://localhost:8731/]
 Module GarlaTo_WS_Optima_Stub
 
     Const SOAP_NS As String = "http://schemas.xmlsoap.org/soap/envelope/"
+    ' the service's namespace: operations in any other are unknown to it
+    Const SERWIS_NS As String = "http://garlato.pl/wsdl/"
 
     ' Operations declared as Sub in the client: they return no value.
     ReadOnly _Operacje_Bez_Wyniku As New HashSet(Of String) From {
@@ -60,7 +62,8 @@ Module GarlaTo_WS_Optima_Stub
             Throw New ArgumentException("Brak operacji w soap:Body")
         End If
         Dim _Operacja As XmlElement = _Body.FirstChild
-        Dim _Ns As String = Security.SecurityElement.Escape(_Operacja.NamespaceURI)
+        If _Operacja.NamespaceURI <> SERWIS_NS Then Throw New ArgumentException("Nieznana operacja: {" & _Operacja.NamespaceURI & "}" & _Operacja.LocalName)
+        Dim _Ns As String = SERWIS_NS
         Dim _Nazwa As String = _Operacja.LocalName
         If _Operacje_Bez_Wyniku.Contains(_Nazwa) Then
             Return Koperta("<" & _Nazwa & "Response xmlns=""" & _Ns & """ />")

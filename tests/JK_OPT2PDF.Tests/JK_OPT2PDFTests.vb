@@ -6,12 +6,14 @@ Imports Program = JK_OPT2PDF.JK_OPT2PDF
 Public Class JK_OPT2PDFTests
 
     Private Shared _Dane As Dictionary(Of String, Integer)
+    ''' <summary>The Optima company of the tests (CDN.Bazy), kept in the database of this run.</summary>
+    Private Shared ReadOnly _Firma As String = "Firma " & _Baza_Testowa
 
     Public Sub New()
         Polacz()
         If _Dane IsNot Nothing Then Exit Sub
-        Tabela_WykonajPolecenie("insert into CDN.Operatorzy (Ope_Kod, Ope_Haslo) values ('ADMIN', '')", True, 0)
-        Tabela_WykonajPolecenie("insert into CDN.Bazy (Baz_Nazwa, Baz_Dostep) values ('" & _Baza_Testowa & "', 'NET:" & _Baza_Testowa & ",localhost')", True, 0)
+        Tabela_WykonajPolecenie("insert into CDN.Operatorzy (Ope_Kod, Ope_Haslo) values ('ADMIN', ''), ('KSIEGOWA', 'tajne')", True, 0)
+        Tabela_WykonajPolecenie("insert into CDN.Bazy (Baz_Nazwa, Baz_Dostep) values ('" & _Firma & "', 'NET:" & _Baza_Testowa & ",localhost')", True, 0)
         _Dane = New Dictionary(Of String, Integer)
         Dim _Knt As Integer = Tabela_Insert("CDN.Kontrahenci", "Knt_Kod, Knt_Nazwa1, Knt_Nazwa2", "N'ALFA', N'Alfa Sp. z o.o.', N'Łódź'", "Knt_KntID", "Knt_KntID", False, 0)
         _Dane("HA") = Tabela_Insert("CDN.TraNag", "TrN_PodID, TrN_NumerPelny, TrN_PodNazwa1, TrN_OdbNazwa1, TrN_Opis", "7, N'FA/1/2026', N'Żabka S.A.', N'Odbiorca', N'Uwagi' + char(13) + char(10) + N'ZAM/15'", "TrN_TrNID", "TrN_TrNID", False, 0)
@@ -37,7 +39,7 @@ Public Class JK_OPT2PDFTests
         For i As Integer = 0 To 20 : p(i) = "" : Next
         p(1) = _Filtry(_Typ) & _Dane(_Typ)
         p(3) = "JK_OPT2PDF"
-        p(5) = _Baza_Testowa
+        p(5) = _Firma
         p(6) = "0"
         p(7) = "2744"
         p(8) = Windows(Path.Combine(Path.GetTempPath(), "jk_wydruki_" & Guid.NewGuid.ToString("N")))
@@ -111,6 +113,17 @@ Public Class JK_OPT2PDFTests
         Assert.Equal(1, Tabela_WykonajPolecenie_ExecuteReader("select OPT2PDF_Archiwalny from dbo.JK_OPT2PDF where OPT2PDF_ID = " & _Pierwszy("OPT2PDF_ID"), False, 0).Rows(0)(0))
     End Sub
 
+    ' The operator, password and company of params 3-5 log in to Optima.
+    <Fact>
+    Public Sub Logowanie_operatorem_i_firma_z_parametrow()
+        Using F As Program = Nowy_Program()
+            Assert.Equal("OK", F.Generuj(Parametry("PS", 3, "KSIEGOWA", 4, "tajne"), 1, 1))
+        End Using
+        Using F As Program = Nowy_Program()
+            Assert.NotEqual("OK", F.Generuj(Parametry("PS", 3, "KSIEGOWA", 4, "zle"), 1, 1))
+        End Using
+    End Sub
+
     ' J5 (PS, PIT, IMIR, LP): each kind finds its record and prints it; an empty print source and id take the defaults.
     <Theory>
     <InlineData("PS", "Dokument: DokumentKK")>
@@ -125,7 +138,7 @@ Public Class JK_OPT2PDFTests
             F._Domyslny_ID_Wydruku = "77"
             Assert.Equal("OK", F.Generuj(Parametry(_Typ, 6, "", 7, "", 8, ""), 1, 1))
             Dim _Plik As String = F._Pliki_Wynikowe(0)
-            Assert.StartsWith(Windows(Path.Combine(_Folder, _Baza_Testowa)).ToUpper, _Plik.ToUpper)
+            Assert.StartsWith(Windows(Path.Combine(_Folder, _Firma)).ToUpper, _Plik.ToUpper)
             Assert.Contains(_Oczekiwany, Tekst_PDF(_Plik))
             Assert.Contains("Wydruk ID: 77   zrodlo: 1", Tekst_PDF(_Plik))
         End Using
