@@ -6,8 +6,8 @@ Public Module JK_FTP
     ''' Uploads _Folder & _Plik to the FTP server of the program's parameters ("Adres FTP",
     ''' "Użytkownik FTP", "Hasło FTP", "FTP active &lt;Tak/Nie&gt;"), into _Folder_FTP below its address.
     ''' Progress goes to the balloon of _Ikona when given, to the progress window with
-    ''' _Okno_Statusu, and the result to the log in _Sciezka_LOG. Returns "OK: address", or the
-    ''' error after "#C".
+    ''' _Okno_Statusu, and the result to the log in _Sciezka_LOG. Returns "OK", or the error after
+    ''' "#C".
     ''' </summary>
     Public Function JK_FTP_Wyslij_Plik(ByVal _Plik As String, ByVal _Folder As String, ByVal _Ikona As NotifyIcon, ByVal _Okno_Statusu As Boolean, ByVal _Folder_FTP As String, ByVal _Sciezka_LOG As String) As String
         Dim _Adres As String = JK_LastChar(Rejestr_Odczytaj("Adres FTP", False).Trim, "/") & If(_Folder_FTP.Trim <> "", JK_LastChar(_Folder_FTP.Trim, "/"), "") & Uri.EscapeDataString(_Plik)
@@ -25,7 +25,7 @@ Public Module JK_FTP
                 S.Write(_Dane, 0, _Dane.Length)
             End Using
             Using O As FtpWebResponse = CType(R.GetResponse(), FtpWebResponse)
-                _Wynik = "OK: " & _Adres
+                _Wynik = "OK"
             End Using
             Postep("#ZWysłano na FTP: " & _Plik, _Ikona, _Okno_Statusu)
         Catch ex As Exception
@@ -33,9 +33,10 @@ Public Module JK_FTP
             Postep(_Wynik, _Ikona, _Okno_Statusu)
         End Try
         If _Sciezka_LOG.Trim <> "" Then
+            Dim _Wiersz As String = If(_Wynik = "OK", "OK: " & _Adres, _Wynik)
             Try
                 Directory.CreateDirectory(_Sciezka_LOG.Trim)
-                File.AppendAllText(JK_LastChar(_Sciezka_LOG.Trim, "") & "JK_FTP_" & Format(Now, "yyyy-MM-dd") & ".log", Format(Now, "yyyy-MM-dd HH:mm:ss") & " " & _Wynik & vbCrLf)
+                File.AppendAllText(JK_LastChar(_Sciezka_LOG.Trim, "\") & "JK_FTP_" & Format(Now, "yyyy-MM-dd") & ".log", Format(Now, "yyyy-MM-dd HH:mm:ss") & " " & _Wiersz & vbCrLf)
             Catch ex As Exception
                 Debug.WriteLine(ex.Message)
             End Try

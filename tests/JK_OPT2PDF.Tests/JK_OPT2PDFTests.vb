@@ -205,15 +205,15 @@ Public Class JK_OPT2PDFTests
         Dim _Dodatkowy As String = Plik_Tymczasowy(_Nazwa & "_zal.txt", "załącznik")
         Dim p As String() = Parametry("LP", 9, _Nazwa & ".pdf", 18, "Tak", 19, "select '" & Windows(_Dodatkowy) & "'")
         Using F As Program = Nowy_Program()
-            Assert.StartsWith("OK", F.Generuj(p, 1, 1))
+            Assert.Equal("OK", F.Generuj(p, 1, 1))
         End Using
         Dim _FTP As String = Path.Combine(Folder_Repozytorium(), "dane_ftp")
         Assert.StartsWith("%PDF", File.ReadAllText(Path.Combine(_FTP, _Nazwa & ".pdf")))
         Assert.Equal("załącznik", File.ReadAllText(Path.Combine(_FTP, _Nazwa & "_zal.txt")))
-        Assert.StartsWith("OK", Status("LP", p(1))("OPT2PDF_FTP_Status"))
+        Assert.Equal("OK", Status("LP", p(1))("OPT2PDF_FTP_Status"))
 
         Using F As Program = Nowy_Program()
-            Assert.StartsWith("OK", F.Generuj(Parametry("LP", 9, _Nazwa & "_2.pdf", 12, "select 'x'", 18, "TakZip"), 1, 1))
+            Assert.Equal("OK", F.Generuj(Parametry("LP", 9, _Nazwa & "_2.pdf", 12, "select 'x'", 18, "TakZip"), 1, 1))
         End Using
         Assert.True(File.Exists(Path.Combine(_FTP, _Nazwa & "_2.pdf.zip")))
     End Sub

@@ -94,7 +94,7 @@ Public Class Okna_i_WysylkaTests
         Dim _Nazwa As String = "ftp_" & Guid.NewGuid.ToString("N") & ".pdf"
         Dim _Plik As String = Plik_Tymczasowy(_Nazwa, "zawartość pliku")
         Dim _Status As String = JK_FTP.JK_FTP_Wyslij_Plik(_Nazwa, Path.GetDirectoryName(_Plik) & "\", Nothing, False, "", "")
-        Assert.StartsWith("OK", _Status)
+        Assert.Equal("OK", _Status)
         Assert.Equal("zawartość pliku", File.ReadAllText(Path.Combine(Folder_Repozytorium(), "dane_ftp", _Nazwa)))
 
         Rejestr_Zapisz("Hasło FTP", "złe", False)
