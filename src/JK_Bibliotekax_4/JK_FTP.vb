@@ -1,5 +1,3 @@
-Imports System.Net
-
 Public Module JK_FTP
 
     ''' <summary>

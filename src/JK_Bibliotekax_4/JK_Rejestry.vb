@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 ''' <summary>The parameters live in HKEY_CURRENT_USER\Software\JK\(program) or, global ones, \Software\JK\Wspolne.</summary>
 Public Module JK_Rejestry
 

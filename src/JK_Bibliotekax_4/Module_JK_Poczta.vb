@@ -1,5 +1,3 @@
-Imports System.Net
-Imports System.Net.Mail
 Imports JK_Bibliotekax_4.JK_Struktury.MyApp_Par_Dodatkowe_Class.Par_Dodatkowy
 
 Public Module Module_JK_Poczta

@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 ' Part of the SQL Server stand-in: turns the T-SQL this project sends into SQLite statements.
 Public Module TSQL_Tlumacz
 

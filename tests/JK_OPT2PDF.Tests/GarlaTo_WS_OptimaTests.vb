@@ -1,5 +1,3 @@
-Imports System.Web.Services.Protocols
-
 Public Class GarlaTo_WS_OptimaTests
 
     ' J11: the stand-in answers with the parameter names and values it read from the wire.

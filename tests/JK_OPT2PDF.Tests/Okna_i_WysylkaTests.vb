@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-Imports System.Windows.Forms
 Imports JK_Bibliotekax_4.JK_Rejestry
 Imports JK_Bibliotekax_4.Module_Form_Status
 

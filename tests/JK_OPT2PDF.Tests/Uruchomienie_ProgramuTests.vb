@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 ''' <summary>The program started as the ERP starts it: one parameter string (Mono, Xvfb; xdotool plays the user).</summary>
 Public Class Uruchomienie_ProgramuTests
 
