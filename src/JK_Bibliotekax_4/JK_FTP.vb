@@ -31,10 +31,8 @@ Public Module JK_FTP
             Postep(_Wynik, _Ikona, _Okno_Statusu)
         End Try
         If _Sciezka_LOG.Trim <> "" Then
-            Dim _Wiersz As String = If(_Wynik = "OK", "OK: " & _Adres, _Wynik)
             Try
-                Directory.CreateDirectory(_Sciezka_LOG.Trim)
-                File.AppendAllText(JK_LastChar(_Sciezka_LOG.Trim, "\") & "JK_FTP_" & Format(Now, "yyyy-MM-dd") & ".log", Format(Now, "yyyy-MM-dd HH:mm:ss") & " " & _Wiersz & vbCrLf)
+                Module_LOG.Dopisz(_Sciezka_LOG.Trim, "JK_FTP_" & Format(Now, "yyyy-MM-dd") & ".log", If(_Wynik = "OK", "OK: " & _Adres, _Wynik))
             Catch ex As Exception
                 Debug.WriteLine(ex.Message)
             End Try

@@ -37,7 +37,7 @@ Public Module JK_Module1
         MyApp_Par_Dodatkowe.AddNew(False, "Ścieżka do programu Optima", "", "Optima")
     End Sub
 
-    Public Function Connection_String(ByVal _Baza As String) As String
+    Private Function Connection_String(ByVal _Baza As String) As String
         Return "Data Source=" & _Serwer & ";Initial Catalog=" & _Baza & ";" &
                If(_Serwer_Integrated_Security, "Integrated Security=True", "user id=" & _Serwer_User & ";password=" & _Serwer_Haslo)
     End Function

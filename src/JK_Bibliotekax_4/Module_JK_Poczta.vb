@@ -2,7 +2,7 @@ Imports JK_Bibliotekax_4.JK_Struktury.MyApp_Par_Dodatkowe_Class.Par_Dodatkowy
 
 Public Module Module_JK_Poczta
 
-    Public Sub Zarejestruj_Parametry_SMTP()
+    Friend Sub Zarejestruj_Parametry_SMTP()
         MyApp_Par_Dodatkowe.AddNew(False, "Serwer SMTP", "localhost", "Poczta SMTP")
         MyApp_Par_Dodatkowe.AddNew(False, "Port SMTP", "25", "Poczta SMTP")
         MyApp_Par_Dodatkowe.AddNew(False, "SMTP SSL <Tak/Nie>", "Nie", "Poczta SMTP", MyApp_Par_Dodatkowe_Enum_Typ_Elementow.ComboBox, New String() {"Tak", "Nie"})

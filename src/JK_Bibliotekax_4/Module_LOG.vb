@@ -17,13 +17,17 @@ Public Module Module_LOG
             Dim _Folder As String = _Sciezka_Do_Pliku
             If _Folder = "" Then _Folder = Rejestr_Odczytaj(_Parametr_Sciezki, False).Trim
             If _Folder = "" Then _Folder = AppDomain.CurrentDomain.BaseDirectory
-            _Folder = JK_LastChar(_Folder, "\")
-            Directory.CreateDirectory(_Folder)
             If _Plik = "" Then _Plik = If(Reflection.Assembly.GetEntryAssembly()?.GetName().Name, "JK") & "_" & Format(Now, "yyyy-MM-dd") & ".log"
-            File.AppendAllText(_Folder & _Plik, Format(Now, "yyyy-MM-dd HH:mm:ss") & " " & _Tekst & vbCrLf)
+            Dopisz(_Folder, _Plik, _Tekst)
         Catch ex As Exception
             Debug.WriteLine(ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>Appends the line, after the date and time, to _Folder\_Plik.</summary>
+    Friend Sub Dopisz(ByVal _Folder As String, ByVal _Plik As String, ByVal _Tekst As String)
+        Directory.CreateDirectory(_Folder)
+        File.AppendAllText(JK_LastChar(_Folder, "\") & _Plik, Format(Now, "yyyy-MM-dd HH:mm:ss") & " " & _Tekst & vbCrLf)
     End Sub
 
 End Module

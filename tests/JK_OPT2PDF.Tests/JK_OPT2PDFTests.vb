@@ -160,17 +160,6 @@ Public Class JK_OPT2PDFTests
         End Using
     End Sub
 
-    Private Function Poczta(ByVal _Znacznik As String) As String
-        For _Proba As Integer = 1 To 50
-            For Each _Plik As String In Directory.GetFiles(Path.Combine(Folder_Repozytorium(), "dane_poczta", "new"))
-                Dim _Tekst As String = File.ReadAllText(_Plik)
-                If _Tekst.Contains(_Znacznik) Then Return _Tekst
-            Next
-            Threading.Thread.Sleep(100)
-        Next
-        Return ""
-    End Function
-
     ' J8: Tak sends the PDF and the extra files, TakZip the zip, to To and Bcc from SQL, with the placeholders replaced.
     <Fact>
     Public Sub Poczta_Tak_i_TakZip()
@@ -180,11 +169,11 @@ Public Class JK_OPT2PDFTests
         Using F As Program = Nowy_Program()
             Assert.Equal("OK", F.Generuj(p, 1, 1))
         End Using
-        Dim _Tak As String = Poczta(_Adresat)
+        Dim _Tak As String = Wiadomosc(_Adresat)
         Assert.Contains("X-RcptTo: " & _Adresat & ", drugi@firma.example, ukryty@firma.example", _Tak)
         Assert.Contains("filename=HA.pdf", _Tak)
         Assert.Contains("filename=warunki.txt", _Tak)
-        Assert.Contains("=?utf-8?Q?Dokument=20FA/1/2026=20dla=20=C5=BBabka=20S.A.?=", _Tak.Replace(vbCrLf & " ", ""))
+        Assert.Contains("Dokument FA/1/2026 dla Żabka S.A.", Odkoduj(_Tak))
         Dim _Wiersz As DataRow = Status("HA", p(1))
         Assert.Equal("OK", _Wiersz("OPT2PDF_eMail_Status"))
         Assert.Equal(_Adresat & " ; drugi@firma.example", _Wiersz("OPT2PDF_eMail_eMail"))
@@ -193,7 +182,7 @@ Public Class JK_OPT2PDFTests
         Using F As Program = Nowy_Program()
             Assert.Equal("OK", F.Generuj(Parametry("PS", 11, "Tak", 12, "select 'tajne'", 13, "TakZip", 14, "select '" & _Adresat2 & "'", 15, "select ''"), 1, 1))
         End Using
-        Dim _Zip As String = Poczta(_Adresat2)
+        Dim _Zip As String = Wiadomosc(_Adresat2)
         Assert.Contains("filename=PS.pdf.zip", _Zip)
         Assert.DoesNotContain("filename=PS.pdf" & vbCrLf, _Zip)
     End Sub

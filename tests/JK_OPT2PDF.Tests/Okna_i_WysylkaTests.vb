@@ -53,13 +53,7 @@ Public Class Okna_i_WysylkaTests
         Dim _Zalaczniki As New ArrayList From {Plik_Tymczasowy("wydruk_1.pdf", "PDF 1"), Plik_Tymczasowy("wydruk_2.pdf", "PDF 2")}
         Assert.True(Module_JK_Poczta.JK_Wyslij_PoczteSMTP("biuro@firma.example", "a@firma.example ; b@firma.example", "ukryty@firma.example",
                     "Wydruk " & _Znacznik & " – zażółć", "<p>Treść wiadomości " & _Znacznik & "</p>", True, False, _Zalaczniki, False))
-        Dim _Wiadomosc As String = Nothing
-        For _Proba As Integer = 1 To 50
-            _Wiadomosc = Directory.GetFiles(Path.Combine(Folder_Repozytorium(), "dane_poczta", "new")).Select(Function(p) File.ReadAllText(p)).
-                FirstOrDefault(Function(t) Odkoduj(t).Contains("Wydruk " & _Znacznik & " – zażółć"))
-            If _Wiadomosc IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
+        Dim _Wiadomosc As String = Wiadomosc("Wydruk " & _Znacznik & " – zażółć")
         Dim _Tekst As String = Odkoduj(_Wiadomosc)
         Assert.Contains("Treść wiadomości " & _Znacznik, _Tekst)
         Assert.Matches("X-RcptTo: .*a@firma.example.*b@firma.example.*ukryty@firma.example", _Wiadomosc)
@@ -72,16 +66,6 @@ Public Class Okna_i_WysylkaTests
         Rejestr_Zapisz("Port SMTP", "25", False)
     End Sub
 
-    ''' <summary>The message's text with its encoded words and base64 parts decoded.</summary>
-    Private Function Odkoduj(ByVal _Surowa As String) As String
-        Dim _Wynik As String = Regex.Replace(_Surowa, "=\?utf-8\?([BQ])\?([^?]*)\?=", Function(m) Text.Encoding.UTF8.GetString(
-            If(m.Groups(1).Value.ToUpper = "B", Convert.FromBase64String(m.Groups(2).Value),
-               Regex.Split(m.Groups(2).Value.Replace("_", " "), "(=[0-9A-F]{2})").SelectMany(Function(c) If(c.StartsWith("="), {Convert.ToByte(c.Substring(1), 16)}, Text.Encoding.ASCII.GetBytes(c))).ToArray())), RegexOptions.IgnoreCase)
-        For Each m As Match In Regex.Matches(_Surowa, "base64\r?\n(?:[^\r\n]+\r?\n)*\r?\n([A-Za-z0-9+/=\r\n]+)", RegexOptions.IgnoreCase)
-            _Wynik &= Text.Encoding.UTF8.GetString(Convert.FromBase64String(m.Groups(1).Value.Replace(vbCr, "").Replace(vbLf, "")))
-        Next
-        Return _Wynik
-    End Function
 
     ' J9 (library side): the file reaches the FTP server; a wrong password gives a #C status.
     <Fact>

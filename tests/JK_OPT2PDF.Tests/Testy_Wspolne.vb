@@ -23,6 +23,29 @@ Friend Module Testy_Wspolne
         Return Path.Combine(_Folder, _Nazwa)
     End Function
 
+    ''' <summary>The message in the SMTP stand-in's Maildir whose decoded text holds _Znacznik.</summary>
+    Friend Function Wiadomosc(ByVal _Znacznik As String) As String
+        For _Proba As Integer = 1 To 50
+            For Each _Plik As String In Directory.GetFiles(Path.Combine(Folder_Repozytorium(), "dane_poczta", "new"))
+                Dim _Tekst As String = File.ReadAllText(_Plik)
+                If Odkoduj(_Tekst).Contains(_Znacznik) Then Return _Tekst
+            Next
+            Threading.Thread.Sleep(100)
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>The message's text with its encoded words and base64 parts decoded.</summary>
+    Friend Function Odkoduj(ByVal _Surowa As String) As String
+        Dim _Wynik As String = Regex.Replace(_Surowa, "=\?utf-8\?([BQ])\?([^?]*)\?=", Function(m) Text.Encoding.UTF8.GetString(
+            If(m.Groups(1).Value.ToUpper = "B", Convert.FromBase64String(m.Groups(2).Value),
+               Regex.Split(m.Groups(2).Value.Replace("_", " "), "(=[0-9A-F]{2})").SelectMany(Function(c) If(c.StartsWith("="), {Convert.ToByte(c.Substring(1), 16)}, Text.Encoding.ASCII.GetBytes(c))).ToArray())), RegexOptions.IgnoreCase)
+        For Each m As Match In Regex.Matches(_Surowa, "base64\r?\n(?:[^\r\n]+\r?\n)*\r?\n([A-Za-z0-9+/=\r\n]+)", RegexOptions.IgnoreCase)
+            _Wynik &= Text.Encoding.UTF8.GetString(Convert.FromBase64String(m.Groups(1).Value.Replace(vbCr, "").Replace(vbLf, "")))
+        Next
+        Return _Wynik
+    End Function
+
     Friend Sub Polacz()
         If _Polaczono Then Exit Sub
         JK_Rejestry.Rejestr_Zapisz("Baza danych firmy", _Baza_Testowa, False)
