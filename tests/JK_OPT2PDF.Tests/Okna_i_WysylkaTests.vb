@@ -66,7 +66,6 @@ Public Class Okna_i_WysylkaTests
         Rejestr_Zapisz("Port SMTP", "25", False)
     End Sub
 
-
     ' J9 (library side): the file reaches the FTP server; a wrong password gives a #C status.
     <Fact>
     Public Sub FTP_wysyla_plik_a_zle_haslo_daje_blad()
