@@ -337,9 +337,9 @@ Public Class JK_OPT2PDF
             Dim param As String() = Command().Split(New Char() {"#"c})
 
 
-            Dim s As [String]
-            For Each s In param
-                s = s.Trim
+            Dim s As Integer
+            For s = 0 To param.Length - 1
+                param(s) = param(s).Trim
             Next s
             If param(0).Trim.ToUpper = "Konfiguracja".ToUpper Then
                 Dim F As New JK_Form_Konfiguracja
@@ -462,7 +462,8 @@ Public Class JK_OPT2PDF
                             param(1) = _dr(0).ToString.Trim
                             _LP += 1
                             _Pliki_Wynikowe = New Collections.ArrayList
-                            _Wynik = Generuj(param, _DT.Rows.Count, _LP)
+                            Dim _Wynik_LP As String = Generuj(param, _DT.Rows.Count, _LP)
+                            If _LP = 1 Or _Wynik = "OK" Then _Wynik = _Wynik_LP
                         Next
                     Else
                         _Pliki_Wynikowe = New Collections.ArrayList
@@ -583,7 +584,8 @@ Public Class JK_OPT2PDF
         If _Zalogowano = True Then
             _Error = ""
             For Each _PODID As String In param(7).trim.Split(",")
-                _Error = Wydruk_OPT2PDF(_OPT_Operator, _OPT_Haslo, _OPT_Firma, param(1).ToString.Trim, param(6).trim, _PODID.Trim, param(8).trim, param(9).trim, Rodzaj_Dok, param)
+                Dim _Wynik_Wydruku As String = Wydruk_OPT2PDF(_OPT_Operator, _OPT_Haslo, _OPT_Firma, param(1).ToString.Trim, param(6).trim, _PODID.Trim, param(8).trim, param(9).trim, Rodzaj_Dok, param)
+                If _Error = "" Or _Error = "OK" Then _Error = _Wynik_Wydruku
 
                 Tabela_WykonajPolecenie("update dbo.JK_OPT2PDF set OPT2PDF_Wydr_Status = '" & Replace(_Error, "'", "''") & "' where OPT2PDF_ID = " & _ID_JK_OPT2PDF, False, 0)
                 Application.DoEvents()
@@ -603,22 +605,22 @@ Public Class JK_OPT2PDF
                     If _Haslo.Trim = "" Then _Haslo = Tabela_WykonajPolecenie_ExecuteReader(_Domyslne_Haslo_Zip.Trim.ToUpper.Replace("@@PRAID@@", _PRAID).Replace("@@PODID@@", _PODID).Replace("@@TRNID@@", _TrnID), False, 0).Rows.Item(0).Item(0)
                     Try
                         'ARCHIWUM ZIP
-                        Dim Z As New Ionic.Zip.ZipFile
-                        If _Haslo.Trim <> "" Then
-                            Dim _pass As String = _Haslo
-                            Z.Password = _pass
-                        End If
-                        For Each Plik As String In _Pliki_Wynikowe
-                            Z.AddFile(Plik, "")
-                        Next
-                        If param(19).trim <> "" Then
-                            Dim _DTD As DataTable = Tabela_WykonajPolecenie_ExecuteReader(param(19).trim, False, 0)
-                            For Each dr As DataRow In _DTD.Rows
-                                Z.AddFile(dr.Item(0), "")
+                        Using Z As New Ionic.Zip.ZipFile
+                            If _Haslo.Trim <> "" Then
+                                Dim _pass As String = _Haslo
+                                Z.Password = _pass
+                            End If
+                            For Each Plik As String In _Pliki_Wynikowe
+                                Z.AddFile(Plik, "")
                             Next
-                        End If
-                        Z.Save(_Pliki_Wynikowe(0) & ".zip")
-                        Z.Dispose()
+                            If param(19).trim <> "" Then
+                                Dim _DTD As DataTable = Tabela_WykonajPolecenie_ExecuteReader(param(19).trim, False, 0)
+                                For Each dr As DataRow In _DTD.Rows
+                                    Z.AddFile(dr.Item(0), "")
+                                Next
+                            End If
+                            Z.Save(_Pliki_Wynikowe(0) & ".zip")
+                        End Using
                         Pokaz_Balon("Zakończono generowanie archiwum wydruku.")
                         _Error = "OK"
                     Catch ex As Exception
@@ -720,23 +722,23 @@ Public Class JK_OPT2PDF
                     If _Haslo.Trim = "" Then _Haslo = Tabela_WykonajPolecenie_ExecuteReader(_Domyslne_Haslo_Zip.Trim.ToUpper.Replace("@@PRAID@@", _PRAID).Replace("@@PODID@@", _PODID).Replace("@@TRNID@@", _TrnID), False, 0).Rows.Item(0).Item(0)
                     Try
                         If _Hasla <> "TAK" Then
-                            Dim Z As New Ionic.Zip.ZipFile
+                            Using Z As New Ionic.Zip.ZipFile
 
-                            If _Haslo.Trim <> "" Then
-                                Dim _pass As String = _Haslo
-                                Z.Password = _pass
-                            End If
-                            For Each Plik As String In _Pliki_Wynikowe
-                                Z.AddFile(Plik, "")
-                            Next
-                            If param(19).trim <> "" Then
-                                Dim _DTD As DataTable = Tabela_WykonajPolecenie_ExecuteReader(param(19).trim, False, 0)
-                                For Each dr As DataRow In _DTD.Rows
-                                    Z.AddFile(dr.Item(0), "")
+                                If _Haslo.Trim <> "" Then
+                                    Dim _pass As String = _Haslo
+                                    Z.Password = _pass
+                                End If
+                                For Each Plik As String In _Pliki_Wynikowe
+                                    Z.AddFile(Plik, "")
                                 Next
-                            End If
-                            Z.Save(_Pliki_Wynikowe(0) & ".zip")
-                            Z.Dispose()
+                                If param(19).trim <> "" Then
+                                    Dim _DTD As DataTable = Tabela_WykonajPolecenie_ExecuteReader(param(19).trim, False, 0)
+                                    For Each dr As DataRow In _DTD.Rows
+                                        Z.AddFile(dr.Item(0), "")
+                                    Next
+                                End If
+                                Z.Save(_Pliki_Wynikowe(0) & ".zip")
+                            End Using
                         End If
                         Threading.Thread.Sleep(500)
                         Application.DoEvents()
