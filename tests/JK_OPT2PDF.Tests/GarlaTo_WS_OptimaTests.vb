@@ -1,6 +1,6 @@
 Public Class GarlaTo_WS_OptimaTests
 
-    ' J11: the stand-in answers with the parameter names and values it read from the wire.
+    ' The stand-in answers with the parameter names and values it read from the wire.
     <Fact>
     Public Sub Wywolanie_synchroniczne_zwraca_wynik_uslugi()
         Dim WS As New GarlaTo_WS_Optima
@@ -21,7 +21,7 @@ Public Class GarlaTo_WS_OptimaTests
         Return _Wynik
     End Function
 
-    ' J12: Async raises Completed with the Result; a fault comes as SoapException or as Error.
+    ' Async raises Completed with the Result; a fault comes as SoapException or as Error.
     <Fact>
     Public Sub Wywolanie_asynchroniczne_i_blad_uslugi()
         Dim WS As New GarlaTo_WS_Optima
@@ -45,7 +45,7 @@ Public Class GarlaTo_WS_OptimaTests
         Assert.Throws(Of Reflection.TargetInvocationException)(Function() f.Result)
     End Sub
 
-    ' J12: the void JSON operations complete without a result; CancelAsync cancels a pending call.
+    ' The void JSON operations complete without a result; CancelAsync cancels a pending call.
     <Fact>
     Public Sub Operacja_bez_wyniku_i_anulowanie()
         Dim WS As New GarlaTo_WS_Optima
@@ -67,7 +67,7 @@ Public Class GarlaTo_WS_OptimaTests
         Assert.Same(_Stan, c.UserState)
     End Sub
 
-    ' J13: the endpoint comes from the setting; default credentials follow the local-URL rule.
+    ' The endpoint comes from the setting; default credentials follow the local-URL rule.
     <Fact>
     Public Sub Adres_z_ustawien_i_domyslne_poswiadczenia()
         Dim WS As New GarlaTo_WS_Optima

@@ -75,7 +75,7 @@ Public Class JK_OPT2PDFTests
         Return Text.Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(_Plik))
     End Function
 
-    ' J1: the program connects and creates its table (with the computed filter id) and the view; a second start changes nothing.
+    ' The program connects and creates its table (with the computed filter id) and the view; a second start changes nothing.
     <Fact>
     Public Sub Start_tworzy_tabele_i_widok()
         Dim _Kolumny As Integer
@@ -90,7 +90,7 @@ Public Class JK_OPT2PDFTests
         Assert.True(Tabele_Czy_Jest_Obiekt("[dbo].[JK_OPT2PDF]", False))
     End Sub
 
-    ' J5 (HA): two print ids give two files; the status row is written, the earlier one archived.
+    ' Two print ids give two files; the status row is written, the earlier one archived.
     <Fact>
     Public Sub Wydruk_HA_dwa_wydruki_i_archiwum()
         Dim p As String() = Parametry("HA", 7, "2744,2745", 9, "SELECT 'FA_' + TrN_NumerPelny + '.pdf' FROM CDN.TraNag WHERE TrN_TrNID = @@TRNID@@")
@@ -124,7 +124,7 @@ Public Class JK_OPT2PDFTests
         End Using
     End Sub
 
-    ' J5 (PS, PIT, IMIR, LP): each kind finds its record and prints it; an empty print source and id take the defaults.
+    ' Each kind finds its record and prints it; an empty print source and id take the defaults.
     <Theory>
     <InlineData("PS", "Dokument: DokumentKK")>
     <InlineData("PIT", "Zmienna Identyfikator = Dkl_DklId")>
@@ -144,7 +144,7 @@ Public Class JK_OPT2PDFTests
         End Using
     End Sub
 
-    ' J7: the zip holds the PDF and the extra files of param 19, under the password from SQL.
+    ' The zip holds the PDF and the extra files of param 19, under the password from SQL.
     <Fact>
     Public Sub Archiwum_z_haslem_i_plikami_dodatkowymi()
         Dim _Dodatkowy As String = Plik_Tymczasowy("regulamin.txt", "regulamin")
@@ -160,7 +160,7 @@ Public Class JK_OPT2PDFTests
         End Using
     End Sub
 
-    ' J8: Tak sends the PDF and the extra files, TakZip the zip, to To and Bcc from SQL, with the placeholders replaced.
+    ' Tak sends the PDF and the extra files, TakZip the zip, to To and Bcc from SQL, with the placeholders replaced.
     <Fact>
     Public Sub Poczta_Tak_i_TakZip()
         Dim _Adresat As String = "do_" & Guid.NewGuid.ToString("N") & "@firma.example"
@@ -187,7 +187,7 @@ Public Class JK_OPT2PDFTests
         Assert.DoesNotContain("filename=PS.pdf" & vbCrLf, _Zip)
     End Sub
 
-    ' J9: Tak uploads each file and the extras, TakZip the zip; the FTP columns of the status row.
+    ' Tak uploads each file and the extras, TakZip the zip; the FTP columns of the status row.
     <Fact>
     Public Sub FTP_Tak_i_TakZip()
         Dim _Nazwa As String = "ftp_" & Guid.NewGuid.ToString("N")
@@ -207,7 +207,7 @@ Public Class JK_OPT2PDFTests
         Assert.True(File.Exists(Path.Combine(_FTP, _Nazwa & "_2.pdf.zip")))
     End Sub
 
-    ' J10: with the progress window an error line stays in it; the log gets every line.
+    ' With the progress window an error line stays in it; the log gets every line.
     <Fact>
     Public Sub Okno_postepu_bledy_i_log()
         Dim _Log As String = Path.Combine(Path.GetTempPath(), "jk_log_" & Guid.NewGuid.ToString("N"))

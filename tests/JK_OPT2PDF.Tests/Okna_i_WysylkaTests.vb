@@ -7,7 +7,7 @@ Public Class Okna_i_WysylkaTests
         Return F.Controls.Find(_Nazwa, True).Single()
     End Function
 
-    ' J2: the dialog shows each registered parameter with its value and saves what is changed.
+    ' The dialog shows each registered parameter with its value and saves what is changed.
     <Fact>
     Public Sub Konfiguracja_pokazuje_i_zapisuje_parametry()
         Dim _Nazwa As String = "Test okna " & Guid.NewGuid.ToString("N")
@@ -28,7 +28,7 @@ Public Class Okna_i_WysylkaTests
         Assert.Equal("zapisany", Rejestr_Odczytaj(_Nazwa & " tekst", False))
     End Sub
 
-    ' J3: the SMTP dialog shows the saved settings and saves the changed ones.
+    ' The SMTP dialog shows the saved settings and saves the changed ones.
     <Fact>
     Public Sub Ustawienia_SMTP_pokazuja_i_zapisuja()
         Rejestr_Zapisz("Port SMTP", "25", False)
@@ -44,7 +44,7 @@ Public Class Okna_i_WysylkaTests
         Rejestr_Zapisz("Użytkownik SMTP", "", False)
     End Sub
 
-    ' J8 (library side): two To addresses, a Bcc and two attachments reach the SMTP server.
+    ' Two To addresses, a Bcc and two attachments reach the SMTP server.
     <Fact>
     Public Sub Poczta_dociera_z_adresatami_i_zalacznikami()
         Rejestr_Zapisz("Serwer SMTP", "localhost", False)
@@ -66,7 +66,7 @@ Public Class Okna_i_WysylkaTests
         Rejestr_Zapisz("Port SMTP", "25", False)
     End Sub
 
-    ' J9 (library side): the file reaches the FTP server; a wrong password gives a #C status.
+    ' The file reaches the FTP server; a wrong password gives a #C status.
     <Fact>
     Public Sub FTP_wysyla_plik_a_zle_haslo_daje_blad()
         Rejestr_Zapisz("Adres FTP", "ftp://localhost/", False)
@@ -83,7 +83,7 @@ Public Class Okna_i_WysylkaTests
         Rejestr_Zapisz("Hasło FTP", "haslo", False)
     End Sub
 
-    ' J10 (library side): #C lines count as errors; the window stays until the user closes it.
+    ' #C lines count as errors; the window stays until the user closes it.
     <Fact>
     Public Sub Okno_postepu_liczy_bledy_i_czeka_na_zamkniecie()
         Dim _Bledy As Integer = Form_Status_Bledow

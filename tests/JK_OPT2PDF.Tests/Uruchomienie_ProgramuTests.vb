@@ -37,7 +37,7 @@ Public Class Uruchomienie_ProgramuTests
         Xdotool("mousemove --window " & _Okno.Split(CChar(vbLf))(0) & " " & x & " " & y & " click 1")
     End Sub
 
-    ' J2, J3: the commands open their dialogs; closing them ends the program with 0.
+    ' The commands open their dialogs; closing them ends the program with 0.
     <Theory>
     <InlineData("Konfiguracja", "Konfiguracja", 727, 517)>
     <InlineData("KonfiguracjaSMTP", "Ustawienia poczty SMTP", 325, 183)>
@@ -49,7 +49,7 @@ Public Class Uruchomienie_ProgramuTests
         End Using
     End Sub
 
-    ' J4: a normal run with the demo licence shows "Licencja dla: …", waits 10 s and ends with 1.
+    ' A normal run with the demo licence shows "Licencja dla: …", waits 10 s and ends with 1.
     <Fact>
     Public Sub Licencja_demo_konczy_z_jedynka()
         Dim _Start As Date = Now
