@@ -1,4 +1,8 @@
+Option Strict On
+Option Explicit On
+
 Imports System
+Imports System.Web
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization

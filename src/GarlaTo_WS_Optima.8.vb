@@ -1,4 +1,0 @@
-Partial Public Class GarlaTo_WS_Optima
-    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
-
-End Class
