@@ -583,16 +583,16 @@ Public Class JK_OPT2PDF
         End If
         If _Zalogowano = True Then
             _Error = ""
-            For Each _PODID As String In param(7).trim.Split(",")
-                Dim _Wynik_Wydruku As String = Wydruk_OPT2PDF(_OPT_Operator, _OPT_Haslo, _OPT_Firma, param(1).ToString.Trim, param(6).trim, _PODID.Trim, param(8).trim, param(9).trim, Rodzaj_Dok, param)
+            For Each _ID_Wydruku As String In param(7).trim.Split(",")
+                Dim _Wynik_Wydruku As String = Wydruk_OPT2PDF(_OPT_Operator, _OPT_Haslo, _OPT_Firma, param(1).ToString.Trim, param(6).trim, _ID_Wydruku.Trim, param(8).trim, param(9).trim, Rodzaj_Dok, param)
                 If _Error = "" Or _Error = "OK" Then _Error = _Wynik_Wydruku
 
                 Tabela_WykonajPolecenie("update dbo.JK_OPT2PDF set OPT2PDF_Wydr_Status = '" & Replace(_Error, "'", "''") & "' where OPT2PDF_ID = " & _ID_JK_OPT2PDF, False, 0)
                 Application.DoEvents()
             Next
             If _Error = "OK" Then
-                Dim _Hasla As String = IIf(param(11).trim <> "", param(11).trim, _Domylnie_Kompresowac.Trim).ToString.Trim.ToUpper
-                If _Hasla = "TAK" Then 'Kompresować archiwum <Tak/Nie>
+                Dim _Kompresowac As String = IIf(param(11).trim <> "", param(11).trim, _Domylnie_Kompresowac.Trim).ToString.Trim.ToUpper
+                If _Kompresowac = "TAK" Then 'Kompresować archiwum <Tak/Nie>
                     Dim _Haslo = ""
                     If param(12).trim <> "" Then
                         Try
@@ -652,7 +652,7 @@ Public Class JK_OPT2PDF
                     'VERSJA WYSYLAC <TAKZIP>
                     Dim Zalaczniki As New ArrayList
                     If _Wysylka_Jednym_Mailem = "TAKZIP" Then
-                        If _Hasla.Trim.ToUpper = "TAK" And _Error = "OK" Then
+                        If _Kompresowac.Trim.ToUpper = "TAK" And _Error = "OK" Then
                             Pokaz_Balon("Załączam plik do poczty (Wysyłać:TAKZIP): " & _Pliki_Wynikowe(0) & ".zip")
                             Zalaczniki.Add(_Pliki_Wynikowe(0) & ".zip")
                             Pokaz_Balon("Załączono plik do poczty (Wysyłać:TAKZIP): " & _Pliki_Wynikowe(0) & ".zip")
@@ -701,11 +701,11 @@ Public Class JK_OPT2PDF
                 Application.DoEvents()
                 Threading.Thread.Sleep(500)
 
-                Dim _Declared_Classs_Form_Status_Formatka As System.Windows.Forms.NotifyIcon
-                _Declared_Classs_Form_Status_Formatka = Nothing
+                Dim _Ikona_Balonu As System.Windows.Forms.NotifyIcon
+                _Ikona_Balonu = Nothing
                 If _Domyslne_Okno_Postepu.ToUpper.Trim = "TAK" Then
                 Else
-                    _Declared_Classs_Form_Status_Formatka = NotifyIcon1
+                    _Ikona_Balonu = NotifyIcon1
                 End If
                 Dim _Czy_wysylac_FTP As String = IIf(param(18).trim <> "", param(18).trim, _Czy_wysylac_plik_na_FTP).ToString.ToUpper
                 If _Czy_wysylac_FTP = "TAKZIP" Then
@@ -721,7 +721,7 @@ Public Class JK_OPT2PDF
                     End If
                     If _Haslo.Trim = "" Then _Haslo = Tabela_WykonajPolecenie_ExecuteReader(_Domyslne_Haslo_Zip.Trim.ToUpper.Replace("@@PRAID@@", _PRAID).Replace("@@PODID@@", _PODID).Replace("@@TRNID@@", _TrnID), False, 0).Rows.Item(0).Item(0)
                     Try
-                        If _Hasla <> "TAK" Then
+                        If _Kompresowac <> "TAK" Then
                             Using Z As New Ionic.Zip.ZipFile
 
                                 If _Haslo.Trim <> "" Then
@@ -743,7 +743,7 @@ Public Class JK_OPT2PDF
                         Threading.Thread.Sleep(500)
                         Application.DoEvents()
                         Pokaz_Balon("#ZZakończono generowanie archiwum wydruku.")
-                        _Error = JK_FTP.JK_FTP_Wyslij_Plik(Mid(_Pliki_Wynikowe(0), InStrRev(_Pliki_Wynikowe(0), "\") + 1) & ".zip", Mid(_Pliki_Wynikowe(0), 1, InStrRev(_Pliki_Wynikowe(0), "\")), _Declared_Classs_Form_Status_Formatka, IsNothing(_Declared_Classs_Form_Status_Formatka), "", _Sciezka_Pliku_LOG)
+                        _Error = JK_FTP.JK_FTP_Wyslij_Plik(Mid(_Pliki_Wynikowe(0), InStrRev(_Pliki_Wynikowe(0), "\") + 1) & ".zip", Mid(_Pliki_Wynikowe(0), 1, InStrRev(_Pliki_Wynikowe(0), "\")), _Ikona_Balonu, IsNothing(_Ikona_Balonu), "", _Sciezka_Pliku_LOG)
                         If Mid(_Error, 1, 2).Trim.ToUpper = "#C" Then
                             Tabela_WykonajPolecenie("update dbo.JK_OPT2PDF set  OPT2PDF_FTP_Data = convert( nvarchar(20), getdate() , 120), OPT2PDF_FTP_Status = N'" & Replace(_Error, "'", "''") & "' where OPT2PDF_ID = " & _ID_JK_OPT2PDF, False, 0)
                         Else
@@ -762,7 +762,7 @@ Public Class JK_OPT2PDF
                         Else
                             _FNP = _Nazwa_Pliku(0)
                         End If
-                        _Error = JK_FTP.JK_FTP_Wyslij_Plik(_FNP, Mid(plik, 1, InStrRev(plik, "\")), _Declared_Classs_Form_Status_Formatka, IsNothing(_Declared_Classs_Form_Status_Formatka), "", _Sciezka_Pliku_LOG)
+                        _Error = JK_FTP.JK_FTP_Wyslij_Plik(_FNP, Mid(plik, 1, InStrRev(plik, "\")), _Ikona_Balonu, IsNothing(_Ikona_Balonu), "", _Sciezka_Pliku_LOG)
                         If Mid(_Error, 1, 2).Trim.ToUpper = "#C" Then
                             Tabela_WykonajPolecenie("update dbo.JK_OPT2PDF set  OPT2PDF_FTP_Data = convert( nvarchar(20), getdate() , 120), OPT2PDF_FTP_Status = N'" & Replace(_Error, "'", "''") & "' where OPT2PDF_ID = " & _ID_JK_OPT2PDF, False, 0)
                         Else
@@ -779,7 +779,7 @@ Public Class JK_OPT2PDF
                             Else
                                 _FNP = _Nazwa(0)
                             End If
-                            _Error = JK_FTP.JK_FTP_Wyslij_Plik(_FNP, Mid(dr.Item(0), 1, InStrRev(dr.Item(0), "\")), _Declared_Classs_Form_Status_Formatka, IsNothing(_Declared_Classs_Form_Status_Formatka), "", _Sciezka_Pliku_LOG)
+                            _Error = JK_FTP.JK_FTP_Wyslij_Plik(_FNP, Mid(dr.Item(0), 1, InStrRev(dr.Item(0), "\")), _Ikona_Balonu, IsNothing(_Ikona_Balonu), "", _Sciezka_Pliku_LOG)
                             If Mid(_Error, 1, 2).Trim.ToUpper = "#C" Then
                                 Tabela_WykonajPolecenie("update dbo.JK_OPT2PDF set  OPT2PDF_FTP_Data = convert( nvarchar(20), getdate() , 120), OPT2PDF_FTP_Status = N'" & Replace(_Error, "'", "''") & "' where OPT2PDF_ID = " & _ID_JK_OPT2PDF, False, 0)
                             Else
