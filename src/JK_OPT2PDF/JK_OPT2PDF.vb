@@ -607,8 +607,7 @@ Public Class JK_OPT2PDF
                         'ARCHIWUM ZIP
                         Using Z As New Ionic.Zip.ZipFile
                             If _Haslo.Trim <> "" Then
-                                Dim _pass As String = _Haslo
-                                Z.Password = _pass
+                                Z.Password = _Haslo
                             End If
                             For Each Plik As String In _Pliki_Wynikowe
                                 Z.AddFile(Plik, "")
@@ -725,8 +724,7 @@ Public Class JK_OPT2PDF
                             Using Z As New Ionic.Zip.ZipFile
 
                                 If _Haslo.Trim <> "" Then
-                                    Dim _pass As String = _Haslo
-                                    Z.Password = _pass
+                                    Z.Password = _Haslo
                                 End If
                                 For Each Plik As String In _Pliki_Wynikowe
                                     Z.AddFile(Plik, "")
@@ -981,8 +979,8 @@ Public Class JK_OPT2PDF
                     oo()
             End Select
 
-            Format.ZrodloID = IIf(ZrodloID.ToString.Trim <> "", ZrodloID, _Domyslny_Wydruk_Standardowy)
-            Format.ID = IIf(ID.ToString.Trim <> "", ID, _Domyslny_ID_Wydruku)
+            Format.ZrodloID = IIf(ZrodloID.Trim <> "", ZrodloID, _Domyslny_Wydruk_Standardowy)
+            Format.ID = IIf(ID.Trim <> "", ID, _Domyslny_ID_Wydruku)
 
             If FiltrTPS.Trim <> "" Then
                 Format.FiltrTPS = FiltrTPS
@@ -1023,14 +1021,14 @@ Public Class JK_OPT2PDF
             End Try
 
 
-            Dim Nowa_nazwa As String = (tmpfname & TMP_Nazwa_Pliku).ToString.Replace("/", "_")
+            Dim Nowa_nazwa As String = (tmpfname & TMP_Nazwa_Pliku).Replace("/", "_")
             If InStrRev(Nowa_nazwa, ".", , CompareMethod.Binary) > 0 Then
                 Nowa_nazwa = Mid(Nowa_nazwa, 1, InStrRev(Nowa_nazwa, ".", , CompareMethod.Binary) - 1) & IIf(_Pliki_Wynikowe.Count + 1 > 1, "_" & Chr(64 + _Pliki_Wynikowe.Count + 1), "") & Mid(Nowa_nazwa, InStrRev(Nowa_nazwa, ".", , CompareMethod.Binary))
             Else
                 Nowa_nazwa = Nowa_nazwa & IIf(_Pliki_Wynikowe.Count + 1 > 1, "_" & Chr(64 + _Pliki_Wynikowe.Count + 1), "")
             End If
-            _Pliki_Wynikowe.Add(Nowa_nazwa.ToString.Replace("/", "_"))
-            Format.PlikDocelowy = Nowa_nazwa.ToString.Replace("/", "_")
+            _Pliki_Wynikowe.Add(Nowa_nazwa.Replace("/", "_"))
+            Format.PlikDocelowy = Nowa_nazwa.Replace("/", "_")
 
             Pokaz_Balon("Generowanie wydruku...")
             Format.Wykonaj(Opty)
