@@ -812,7 +812,7 @@ Public Class JK_OPT2PDF
             Dim Opty As CDNLib.Dictionary = Sesja.CreateObject("CDNLib.Dictionary")
 
             Dim Format As Object = Sesja.CreateObject("CDN.WydrFormat")
-            Dim _Rekor_Dokumentu_Wydrukowywnego As New Object
+            Dim _Rekor_Dokumentu_Wydrukowywnego As Object
             Dim _Identyfikator_Filtr As Object = Sesja.CreateObject("CDN.ZmiennaDyn")
 
             Select Case (_Rodzaj_Dokumentu)
